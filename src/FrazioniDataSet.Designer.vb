@@ -586,3 +586,86 @@ Public Class FrazioniDataSet
         End Property
     End Class
 End Class
+
+Namespace FrazioniDataSetTableAdapters
+    
+    '''<summary>
+    '''Represents the connection and commands used to retrieve and save data.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true)>  _
+    Partial Public Class FrazioniTableAdapter
+        Inherits Global.System.ComponentModel.Component
+        
+        Private Const SelectFrazioni As String = "SELECT ID, Comune, Provincia, Frazione FROM Frazioni"
+        
+        Private _adapter As Global.Mono.Data.Sqlite.SqliteDataAdapter
+        
+        Private _clearBeforeFill As Boolean
+        
+        Public Property ClearBeforeFill() As Boolean
+            Get
+                Return Me._clearBeforeFill
+            End Get
+            Set
+                Me._clearBeforeFill = value
+            End Set
+        End Property
+        
+        Private ReadOnly Property Adapter() As Global.Mono.Data.Sqlite.SqliteDataAdapter
+            Get
+                If (Me._adapter Is Nothing) Then
+                    Me.InitAdapter
+                End If
+                Return Me._adapter
+            End Get
+        End Property
+        
+        Private Sub InitAdapter()
+            Dim connection As Global.Mono.Data.Sqlite.SqliteConnection = New Global.Mono.Data.Sqlite.SqliteConnection(Global.Frazioni.My.MySettings.Default.FrazioniConnectionString)
+            Me._adapter = New Global.Mono.Data.Sqlite.SqliteDataAdapter(SelectFrazioni, connection)
+            Me._adapter.InsertCommand = New Global.Mono.Data.Sqlite.SqliteCommand("INSERT INTO Frazioni (Comune, Provincia, Frazione) VALUES (@Comune, @Provincia, @Frazione); " & SelectFrazioni & " WHERE ID = last_insert_rowid()", connection)
+            Me.AddColumnParameters(Me._adapter.InsertCommand)
+            Me._adapter.UpdateCommand = New Global.Mono.Data.Sqlite.SqliteCommand("UPDATE Frazioni SET Comune = @Comune, Provincia = @Provincia, Frazione = @Frazione WHERE ID = @Original_ID", connection)
+            Me.AddColumnParameters(Me._adapter.UpdateCommand)
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.Mono.Data.Sqlite.SqliteParameter("@Original_ID", Global.System.Data.DbType.Int32, "ID") With {.SourceVersion = Global.System.Data.DataRowVersion.Original})
+            Me._adapter.DeleteCommand = New Global.Mono.Data.Sqlite.SqliteCommand("DELETE FROM Frazioni WHERE ID = @Original_ID", connection)
+            Me._adapter.DeleteCommand.Parameters.Add(New Global.Mono.Data.Sqlite.SqliteParameter("@Original_ID", Global.System.Data.DbType.Int32, "ID") With {.SourceVersion = Global.System.Data.DataRowVersion.Original})
+        End Sub
+        
+        Private Sub AddColumnParameters(ByVal command As Global.Mono.Data.Sqlite.SqliteCommand)
+            command.Parameters.Add(New Global.Mono.Data.Sqlite.SqliteParameter("@Comune", Global.System.Data.DbType.String, "Comune"))
+            command.Parameters.Add(New Global.Mono.Data.Sqlite.SqliteParameter("@Provincia", Global.System.Data.DbType.String, "Provincia"))
+            command.Parameters.Add(New Global.Mono.Data.Sqlite.SqliteParameter("@Frazione", Global.System.Data.DbType.String, "Frazione"))
+        End Sub
+        
+        '''<summary>
+        '''Fills the table with the rows that the select text finds, the value, if any, bound to @Testo.
+        '''</summary>
+        Private Function FillWith(ByVal dataTable As FrazioniDataSet.FrazioniDataTable, ByVal selectText As String, ByVal testo As String) As Integer
+            Me.Adapter.SelectCommand.CommandText = selectText
+            Me.Adapter.SelectCommand.Parameters.Clear
+            Me.Adapter.SelectCommand.Parameters.AddWithValue("@Testo", testo)
+            If (Me.ClearBeforeFill = true) Then
+                dataTable.Clear
+            End If
+            Return Me.Adapter.Fill(dataTable)
+        End Function
+        
+        Public Overridable Function Fill(ByVal dataTable As FrazioniDataSet.FrazioniDataTable) As Integer
+            Return Me.FillWith(dataTable, SelectFrazioni, Nothing)
+        End Function
+        
+        Public Overridable Function FillByFrazione(ByVal dataTable As FrazioniDataSet.FrazioniDataTable, ByVal Frazione As String) As Integer
+            Return Me.FillWith(dataTable, SelectFrazioni & " WHERE Frazione LIKE '%' || @Testo || '%'", Frazione)
+        End Function
+        
+        Public Overridable Function FillByComune(ByVal dataTable As FrazioniDataSet.FrazioniDataTable, ByVal Comune As String) As Integer
+            Return Me.FillWith(dataTable, SelectFrazioni & " WHERE Comune LIKE '%' || @Testo || '%'", Comune)
+        End Function
+        
+        Public Overridable Function Update(ByVal dataTable As FrazioniDataSet.FrazioniDataTable) As Integer
+            Return Me.Adapter.Update(dataTable)
+        End Function
+    End Class
+End Namespace
