@@ -11,6 +11,10 @@ Public Class frmFrazioni
 #Region " Oggetti - Form "
 
     Private Sub frmFrazioni_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Mono lays a ToolStripTextBox out at its TextBox's preferred width, 0 while the box is empty:
+        ' the minimum keeps it at its designed width.
+        txtCriterio.TextBox.MinimumSize = New Size(250, 0)
+
         ' Selezione della casella di ricerca
         txtCriterio.SelectAll()
         txtCriterio.Focus()
@@ -51,7 +55,12 @@ Public Class frmFrazioni
 
     Private Sub btnLink_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLink.Click
         ' Apertura del browser sul sito ufficiale
-        System.Diagnostics.Process.Start("http://www.pelvotro.it")
+        ' Mono cannot shell-execute an address on Linux, so there the desktop's opener is handed it.
+        If Environment.OSVersion.Platform = PlatformID.Unix Then
+            System.Diagnostics.Process.Start("xdg-open", "http://www.pelvotro.it")
+        Else
+            System.Diagnostics.Process.Start("http://www.pelvotro.it")
+        End If
     End Sub
 
     Private Sub btnEsci_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEsci.Click
