@@ -115,6 +115,12 @@ Public Class ModificheTests
         Return dialogo.FrazioniDataGridView.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(1).Value) = frazione).Index
     End Function
 
+    ''' <summary>Clicks "Modifiche" in the main window and acts in the dialog once it is shown.</summary>
+    Private Shared Sub NelDialogo(finestra As Global.Frazioni.frmFrazioni, azione As Action(Of Global.Frazioni.frmModifiche))
+        AlPrimoIdle(Sub() azione(Global.Frazioni.My.MyProject.Forms.frmModifiche))
+        finestra.btnModifiche.PerformClick()
+    End Sub
+
     Private Shared Sub Elimina(dialogo As Global.Frazioni.frmModifiche, frazione As String)
         dialogo.FrazioniDataGridView.CurrentCell = dialogo.FrazioniDataGridView.Rows(Riga(dialogo, frazione)).Cells(0)
         dialogo.BindingNavigatorDeleteItem.PerformClick()
@@ -124,13 +130,11 @@ Public Class ModificheTests
     Sub LeRigheAggiunteConOkSiTrovano()
         NuovoDatabase()
         Dim finestra = FinestraPrincipale()
-        AlPrimoIdle(Sub()
-                        Dim dialogo = Global.Frazioni.My.MyProject.Forms.frmModifiche
-                        Aggiungi(dialogo, "Cuneo", "Borgo San Dalmazzo", "CN")
-                        Aggiungi(dialogo, "Cuneo", "Madonna dell'Olmo", "CN")
-                        dialogo.btnOk.PerformClick()
-                    End Sub)
-        finestra.btnModifiche.PerformClick()
+        NelDialogo(finestra, Sub(dialogo)
+                                 Aggiungi(dialogo, "Cuneo", "Borgo San Dalmazzo", "CN")
+                                 Aggiungi(dialogo, "Cuneo", "Madonna dell'Olmo", "CN")
+                                 dialogo.btnOk.PerformClick()
+                             End Sub)
         Assert.Equal("Trovata 1 corrispondenza per la ricerca di 'OLMO' in Frazioni", Cerca(finestra, "olmo"))
         finestra.cbTipoCriterio.SelectedIndex = 1
         Assert.Equal("Trovate 2 corrispondenze per la ricerca di 'CUNEO' in Comuni", Cerca(finestra, "cuneo"))
@@ -141,13 +145,11 @@ Public Class ModificheTests
     Sub LeRigheCambiateEdEliminateConOkSiSalvano()
         NuovoDatabase({"Borgo San Dalmazzo", "Cuneo", "CN"}, {"Madonna dell'Olmo", "Cuneo", "CN"})
         Dim finestra = FinestraPrincipale()
-        AlPrimoIdle(Sub()
-                        Dim dialogo = Global.Frazioni.My.MyProject.Forms.frmModifiche
-                        Elimina(dialogo, "Borgo San Dalmazzo")
-                        Scrivi(dialogo, Riga(dialogo, "Madonna dell'Olmo"), "Alba")
-                        dialogo.btnOk.PerformClick()
-                    End Sub)
-        finestra.btnModifiche.PerformClick()
+        NelDialogo(finestra, Sub(dialogo)
+                                 Elimina(dialogo, "Borgo San Dalmazzo")
+                                 Scrivi(dialogo, Riga(dialogo, "Madonna dell'Olmo"), "Alba")
+                                 dialogo.btnOk.PerformClick()
+                             End Sub)
         finestra.cbTipoCriterio.SelectedIndex = 1
         Assert.StartsWith("Nessuna corrispondenta", Cerca(finestra, "cuneo"))
         Assert.Equal("Trovata 1 corrispondenza per la ricerca di 'ALBA' in Comuni", Cerca(finestra, "alba"))
@@ -159,14 +161,12 @@ Public Class ModificheTests
     Sub AnnullaNonSalvaNulla()
         NuovoDatabase({"Borgo San Dalmazzo", "Cuneo", "CN"}, {"Madonna dell'Olmo", "Cuneo", "CN"})
         Dim finestra = FinestraPrincipale()
-        AlPrimoIdle(Sub()
-                        Dim dialogo = Global.Frazioni.My.MyProject.Forms.frmModifiche
-                        Aggiungi(dialogo, "Cuneo", "Cuneo Vecchia", "CN")
-                        Elimina(dialogo, "Borgo San Dalmazzo")
-                        Scrivi(dialogo, Riga(dialogo, "Madonna dell'Olmo"), "Alba")
-                        dialogo.btnAnnulla.PerformClick()
-                    End Sub)
-        finestra.btnModifiche.PerformClick()
+        NelDialogo(finestra, Sub(dialogo)
+                                 Aggiungi(dialogo, "Cuneo", "Cuneo Vecchia", "CN")
+                                 Elimina(dialogo, "Borgo San Dalmazzo")
+                                 Scrivi(dialogo, Riga(dialogo, "Madonna dell'Olmo"), "Alba")
+                                 dialogo.btnAnnulla.PerformClick()
+                             End Sub)
         finestra.cbTipoCriterio.SelectedIndex = 1
         Cerca(finestra, "cuneo")
         Assert.Equal({"Borgo San Dalmazzo", "Madonna dell'Olmo"}, Frazioni(finestra))
