@@ -48,6 +48,12 @@ Public Class frmFrazioni
         End If
     End Sub
 
+    Private Sub FrazioniDataGridView_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles FrazioniDataGridView.KeyDown
+        ' Mono registers a menu shortcut only when it is set before the item joins its menu, so
+        ' the menu's Ctrl+C reaches the grid as a plain key.
+        If e.KeyData = CopiaToolStripMenuItem.ShortcutKeys Then CopiaToolStripMenuItem.PerformClick()
+    End Sub
+
     Private Sub btnModifiche_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnModifiche.Click
         ' Mostra il form per le modifiche al database delle frazioni
         frmModifiche.ShowDialog()

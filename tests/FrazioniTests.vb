@@ -70,6 +70,20 @@ Public Class RicercaTests
     End Sub
 
     <Fact>
+    Sub CtrlCCopiaLaCellaSelezionata()
+        NuovoDatabase({"Borgo San Dalmazzo", "Cuneo", "CN"})
+        Dim finestra = FinestraPrincipale()
+        Cerca(finestra, "borgo")
+        Clipboard.SetText("vuoto")
+        Dim griglia = finestra.FrazioniDataGridView
+        griglia.CurrentCell = griglia.Rows(0).Cells(2)
+        ' The key goes to the grid's own key handling, as a key pressed in the grid does.
+        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(griglia, {New KeyEventArgs(Keys.Control Or Keys.C)})
+        Assert.Equal("CN", Clipboard.GetText())
+        finestra.Close()
+    End Sub
+
+    <Fact>
     Sub IlLinkApreIlSitoDellAutore()
         NuovoDatabase()
         ' The desktop's opener is replaced by one that writes down the address it is handed.
