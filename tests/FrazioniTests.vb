@@ -18,6 +18,21 @@ Public Class AvvioTests
     End Sub
 
     <Fact>
+    Sub ChiudiTerminaIlProgramma()
+        NuovoDatabase()
+        Dim chiusa As Boolean
+        AlPrimoIdle(Sub()
+                        Dim finestra = Global.Frazioni.My.MyProject.Forms.frmFrazioni
+                        finestra.btnEsci.PerformClick()
+                        chiusa = finestra.IsDisposed
+                        ' Should Chiudi fail, the window is closed here so that Run still returns.
+                        If Not chiusa Then finestra.Close()
+                    End Sub)
+        Global.Frazioni.My.MyProject.Application.Run(New String() {})
+        Assert.True(chiusa)
+    End Sub
+
+    <Fact>
     Sub LaCasellaDiRicercaHaLarghezza()
         NuovoDatabase()
         Dim finestra = FinestraPrincipale()
@@ -51,6 +66,28 @@ Public Class RicercaTests
         finestra.cbTipoCriterio.SelectedIndex = 1
         Assert.Equal("Trovate 2 corrispondenze per la ricerca di 'CUNEO' in Comuni", Cerca(finestra, "cuneo"))
         Assert.Equal({"Borgo San Dalmazzo", "Madonna dell'Olmo"}, Frazioni(finestra))
+        finestra.Close()
+    End Sub
+
+    <Fact>
+    Sub CercaDoveNonPrevistoAvvisaERipristina()
+        NuovoDatabase({"Borgo San Dalmazzo", "Cuneo", "CN"})
+        Dim finestra = FinestraPrincipale()
+        ' Typing into "dove" leaves it with no item selected.
+        finestra.cbTipoCriterio.SelectedIndex = -1
+        finestra.cbTipoCriterio.Text = "Ovunque"
+        Dim messaggio As String = Nothing
+        ' The warning is a modal message box: it is read and closed from inside its own loop.
+        AlPrimoIdle(Sub()
+                        Dim avviso = Application.OpenForms.Cast(Of Form)().Single(Function(f) f.Text = "Attenzione")
+                        messaggio = CStr(avviso.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(avviso))
+                        avviso.Close()
+                    End Sub)
+        Cerca(finestra, "borgo")
+        Assert.Equal("Impossibile effettuare la ricerca in 'Ovunque'.", messaggio)
+        Assert.Equal("Frazioni", finestra.cbTipoCriterio.Text)
+        Assert.Equal("Pronto", finestra.lblStatoSx.Text)
+        Assert.True(finestra.txtCriterio.Enabled AndAlso finestra.cbTipoCriterio.Enabled AndAlso finestra.btnCerca.Enabled)
         finestra.Close()
     End Sub
 
