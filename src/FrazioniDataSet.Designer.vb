@@ -603,6 +603,10 @@ Namespace FrazioniDataSetTableAdapters
         
         Private _clearBeforeFill As Boolean
         
+        Shared Sub New()
+            Global.Mono.Data.Sqlite.SqliteFunction.RegisterFunction(GetType(Maiuscolo))
+        End Sub
+        
         Public Property ClearBeforeFill() As Boolean
             Get
                 Return Me._clearBeforeFill
@@ -657,15 +661,31 @@ Namespace FrazioniDataSetTableAdapters
         End Function
         
         Public Overridable Function FillByFrazione(ByVal dataTable As FrazioniDataSet.FrazioniDataTable, ByVal Frazione As String) As Integer
-            Return Me.FillWith(dataTable, SelectFrazioni & " WHERE Frazione LIKE '%' || @Testo || '%'", Frazione)
+            Return Me.FillWith(dataTable, SelectFrazioni & " WHERE UPPER(Frazione) LIKE '%' || UPPER(@Testo) || '%'", Frazione)
         End Function
         
         Public Overridable Function FillByComune(ByVal dataTable As FrazioniDataSet.FrazioniDataTable, ByVal Comune As String) As Integer
-            Return Me.FillWith(dataTable, SelectFrazioni & " WHERE Comune LIKE '%' || @Testo || '%'", Comune)
+            Return Me.FillWith(dataTable, SelectFrazioni & " WHERE UPPER(Comune) LIKE '%' || UPPER(@Testo) || '%'", Comune)
         End Function
         
         Public Overridable Function Update(ByVal dataTable As FrazioniDataSet.FrazioniDataTable) As Integer
             Return Me.Adapter.Update(dataTable)
+        End Function
+    End Class
+    
+    '''<summary>
+    '''UPPER for the searches: SQLite's own leaves letters beyond ASCII, such as à, as they are, and its LIKE
+    '''matches only ASCII letters whatever their case.
+    '''</summary>
+    <Global.Mono.Data.Sqlite.SqliteFunction(Name:="UPPER", Arguments:=1, FuncType:=Global.Mono.Data.Sqlite.FunctionType.Scalar)>  _
+    Friend Class Maiuscolo
+        Inherits Global.Mono.Data.Sqlite.SqliteFunction
+        
+        Public Overrides Function Invoke(ByVal args() As Object) As Object
+            If (TypeOf args(0) Is String) Then
+                Return UCase(CType(args(0),String))
+            End If
+            Return args(0)
         End Function
     End Class
 End Namespace

@@ -55,17 +55,20 @@ Public Class RicercaTests
         Assert.Equal({"Madonna dell'Olmo"}, Frazioni(finestra))
         Assert.Equal("Trovate 2 corrispondenze per la ricerca di 'BORG' in Frazioni", Cerca(finestra, "borg"))
         Assert.Equal({"Borgo San Dalmazzo", "Borgata Ruà"}, Frazioni(finestra))
+        ' Letters beyond ASCII match whatever their case.
+        Assert.Equal("Trovata 1 corrispondenza per la ricerca di 'RUÀ' in Frazioni", Cerca(finestra, "ruà"))
         Assert.Equal("Pronto", finestra.lblStatoSx.Text)
         finestra.Close()
     End Sub
 
     <Fact>
     Sub CercaPerComune()
-        NuovoDatabase({"Borgo San Dalmazzo", "Cuneo", "CN"}, {"Madonna dell'Olmo", "Cuneo", "CN"}, {"Cuneo Vecchia", "Alba", "CN"})
+        NuovoDatabase({"Borgo San Dalmazzo", "Cuneo", "CN"}, {"Madonna dell'Olmo", "Cuneo", "CN"}, {"Cuneo Vecchia", "Alba", "CN"}, {"Vecchiazzano", "Forlì", "FC"})
         Dim finestra = FinestraPrincipale()
         finestra.cbTipoCriterio.SelectedIndex = 1
         Assert.Equal("Trovate 2 corrispondenze per la ricerca di 'CUNEO' in Comuni", Cerca(finestra, "cuneo"))
         Assert.Equal({"Borgo San Dalmazzo", "Madonna dell'Olmo"}, Frazioni(finestra))
+        Assert.Equal("Trovata 1 corrispondenza per la ricerca di 'FORLÌ' in Comuni", Cerca(finestra, "forlì"))
         finestra.Close()
     End Sub
 
